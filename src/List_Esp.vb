@@ -159,15 +159,13 @@ EventExitSub:
         If InStr(Vorto, "?") <> 1 Then GoTo Quest4
 Quest3: 'Begin.
         NVorto = Mid(Vorto, 2, Len(Vorto) - 1)
-        ' Only the table for the first character is loaded, keyed by that character written twice:
-        ' "kato" gives "kk".
-        Letter = Mid(NVorto, 1, 1) & Mid(NVorto, 1, 1)
+        ' Only the table for the first character is loaded, named by L() at that character's place
+        ' in the alphabet: "kato" gives "KK", "æevalo" gives "CX".
+        Letter = L(InStr("ABCÆDEFGØHÐIJÅKLMNOPRSÞTUÝVZ", UCase(Mid(NVorto, 1, 1))))
         TabelOpstellen()
         For J = 1 To N
             If Woord(J) = NVorto Then
-                ' Here the row is cut after the first match of Vorto, leading space included, not
-                ' at the "y".
-                XY = InStr(Tekst(J), Vorto) 'Teksten van het gezochte woord plaatsen.
+                XY = InStr(Tekst(J), "y") 'Teksten van het gezochte woord plaatsen.
                 Gegevens = Mid(Tekst(J), XY + 1, Len(Tekst(J)))
                 SchermOpvullen()
                 Lijst1.Rows.Add(Woord(J), Gegevens)
@@ -205,7 +203,7 @@ Quest4: 'Middeldeel.
             TabelOpstellen()
             For J = 1 To N
                 If InStr(Woord(J), BeginVan) <> 0 Then
-                    If Mid(Woord(J), Len(BeginVan) + 2, Len(BeginVan)) = EindVan Then
+                    If Mid(Woord(J), Len(BeginVan) + 2, Len(EindVan)) = EindVan Then
                         XY = InStr(Tekst(J), "y") 'Gehele rij m. de letter y erin.
                         Gegevens = Mid(Tekst(J), XY + 1, Len(Tekst(J)))
                         SchermOpvullen()
@@ -228,7 +226,7 @@ Quest2: 'Begin.
                 ' An empty headword ends the scan of the current table.
                 If LE = 0 Then Exit For
                 If Len(Woord(J)) >= Len(EindVan) Then
-                    If Mid(Woord(J), LE - 2, Len(EindVan)) = EindVan Then  'Woord invullen.
+                    If Mid(Woord(J), LE - Len(EindVan) + 1, Len(EindVan)) = EindVan Then  'Woord invullen.
                         XY = InStr(Tekst(J), "y")
                         Gegevens = Mid(Tekst(J), XY + 1, Len(Tekst(J)))
                         SchermOpvullen()

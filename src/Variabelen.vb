@@ -59,8 +59,7 @@ Module Variabelen
             A = A + 1
         Loop
         FileClose(1)
-        ' N ends one past the last headword, so entries run 1 to N - 1; three lines read give N =
-        ' 4.
-        N = A
+        ' N is the last headword read, so entries run 1 to N; three lines read give N = 3.
+        N = A - 1
     End Sub
 End Module
