@@ -1,0 +1,57 @@
+''' <summary>
+''' The main window's headword lookup and its list, sized by Litergrando.
+''' </summary>
+Public Class HoofdvensterTests
+    Implements IDisposable
+
+    Private E As Esperanto = Hoofdvenster()
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        E.Dispose()
+        GeenXX()
+    End Sub
+
+    <Fact>
+    Public Sub OpzoekenToontUitlegEnFWWoordenInPunt()
+        Punt = 8.0!
+        FW = 2
+        E.TextWoord.Text = "Kat"
+        Getypt(E.TextWoord, ChrW(13))
+        Assert.Equal(" macska [áll] // kateto: kiscica", E.TextVolledigWoord.Text)
+        Assert.Equal({"kato", "katoj"}, E.Lijst.Items.Cast(Of String)())
+        Assert.Equal(8.0!, E.Lijst.Font.SizeInPoints)
+        E.Lijst.SelectedIndex = 1
+        Assert.Equal(" macskák [áll]", E.TextVolledigWoord.Text)
+        E.AnderWoordKnop.PerformClick()
+        Assert.Equal({"", "", "0"}, {E.TextWoord.Text, E.TextVolledigWoord.Text, CStr(E.Lijst.Items.Count)})
+        Assert.Equal("ý", Getypt(E.TextWoord, ChrW(21)))
+    End Sub
+
+    <Fact>
+    Public Sub GeenHoofdwoordBegintZo()
+        For Each Titel As String In {"kz", "*a"}
+            E.TextWoord.Text = Titel
+            E.Opzoeken()
+            Assert.Equal("A szótárban nincs '" & Titel & "' kezdetű címszó.", E.TextVolledigWoord.Text)
+            Assert.Empty(E.Lijst.Items)
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub StartLeestPuntEnFWVanLitergrando()
+        Using F As New Litergrando()
+            F.Show()
+            F.Option10.Checked = True
+            F.OK_Button.PerformClick()
+        End Using
+        Gegevensindex1 = New RecordIndex1()
+        E.Dispose()
+        E = Hoofdvenster()
+        Assert.Equal({10.0, 37.0}, {CDbl(Punt), CDbl(FW)})
+        GeenXX()
+        Gegevensindex1 = New RecordIndex1()
+        E.Dispose()
+        E = Hoofdvenster()
+        Assert.Equal({12.0, 29.0}, {CDbl(Punt), CDbl(FW)})
+    End Sub
+End Class
