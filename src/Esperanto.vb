@@ -121,25 +121,25 @@ Public Class Esperanto
     End Function
 
     ''' <summary>
-    ''' The search windows call Esperanto.Show() when they are left by their own button; Show is
-    ''' repeated here for a window closed by its close box.
+    ''' A search window is shown in place of the main window. Its own button calls
+    ''' Esperanto.Show(); FormClosed does so as well for a window closed by its close box.
     ''' </summary>
-    Private Sub ListKnop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListKnop.Click
+    Private Sub Zoekvenster(ByVal Scherm As Form)
+        AddHandler Scherm.FormClosed, Sub() Show()
+        Scherm.Show()
         Hide()
-        Venster(List_Esp)
-        Show()
+    End Sub
+
+    Private Sub ListKnop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListKnop.Click
+        Zoekvenster(List_Esp)
     End Sub
 
     Private Sub TekstKnop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TekstKnop.Click
-        Hide()
-        Venster(Uitleg_Esp)
-        Show()
+        Zoekvenster(Uitleg_Esp)
     End Sub
 
     Private Sub VignetKnop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VignetKnop.Click
-        Hide()
-        Venster(Vignet_Esp)
-        Show()
+        Zoekvenster(Vignet_Esp)
     End Sub
 
     ''' <summary>
