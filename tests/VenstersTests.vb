@@ -17,6 +17,14 @@ Public Class VenstersTests
     End Sub
 
     <Fact>
+    Public Sub ZoekvensterDichtBrengtHoofdvensterTerug()
+        E.ListKnop.PerformClick()
+        Assert.False(E.Visible)
+        Application.OpenForms.OfType(Of List_Esp)().Single().Close()
+        Assert.True(E.Visible)
+    End Sub
+
+    <Fact>
     Public Sub SzovegZoektInDeTekstenInHoofdletters()
         Using F As New Uitleg_Esp()
             F.Show()
