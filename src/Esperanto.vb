@@ -72,6 +72,8 @@ Public Class Esperanto
             TextVolledigWoord.Text = "A szótárban nincs '" & Vorto & "' kezdetű címszó."
             Exit Sub
         End If
+        ' A count below 1, from Litergrando's box or XX.TXT, gives the base row's 29 words.
+        If FW < 1 Then FW = 29
         ' Each entry is the text after the first "y", with "xz" shown as "//" as in the search
         ' windows; the list keeps the entries of its words for a click on one of them.
         For J = TROV To Math.Min(N, TROV + FW - 1)

@@ -37,6 +37,32 @@ Public Class HoofdvensterTests
         Next
     End Sub
 
+    ''' <summary>
+    ''' Betűméret is opened by its button and its OK pressed once it shows: a count of "abc" and
+    ''' then one of "-5", the second read back at the next start.
+    ''' </summary>
+    <Fact>
+    Public Sub WoordenaantalOnderEenGeeftDeBasisrij()
+        For Each Aantal As String In {"abc", "-5"}
+            Dim Venster As Litergrando = Global.Hungara_Esp.My.MyProject.Forms.Litergrando
+            AddHandler Venster.Shown, Sub()
+                                          Venster.TextBox3.Text = Aantal
+                                          Venster.OK_Button.PerformClick()
+                                      End Sub
+            E.TextWoord.Text = "ka"
+            E.Opzoeken()
+            E.LiterKnop.PerformClick()
+            Assert.Equal({29, 8}, {FW, E.Lijst.Items.Count})
+        Next
+        Gegevensindex1 = New RecordIndex1()
+        E.Dispose()
+        E = Hoofdvenster()
+        Assert.Equal(-5, FW)
+        E.TextWoord.Text = "ka"
+        E.Opzoeken()
+        Assert.Equal({29, 8}, {FW, E.Lijst.Items.Count})
+    End Sub
+
     <Fact>
     Public Sub StartLeestPuntEnFWVanLitergrando()
         Using F As New Litergrando()
