@@ -42,10 +42,9 @@ Public Class Vignet_Esp
             Exit Sub
         End If
 
-        ' Vignet keeps only the first seven characters, so a label with its brackets must be at
-        ' most seven characters long for the closing bracket to be found. For "[agr]" PL is 5 and
-        ' Vinjet becomes "[agr]".
-        Vignet = Mid(Lijst1.Text, 1, 7)
+        ' Vignet keeps the label up to the tab, so the first "]" closes the label itself. For
+        ' "[agr]" PL is 5 and Vinjet becomes "[agr]"; "[átv is]" gives PL 8.
+        Vignet = Mid(Lijst1.Text, 1, InStr(Lijst1.Text, vbTab))
 
         PL = InStr(Vignet, "]")
         Vinjet = Mid(Lijst1.Text, 1, PL)

@@ -51,6 +51,16 @@ Public Class VenstersTests
     End Sub
 
     <Fact>
+    Public Sub CimkeVanAchtTekensWordtHeelGezocht()
+        Using F As New Vignet_Esp()
+            F.Show()
+            F.Lijst1.SelectedIndex = 5
+            Assert.Empty(Kolom(F.Lijst, 0))
+            Assert.StartsWith("A szótár  0x tartalmazza a(z) [átv is]", F.AantalText.Text)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub BetumeretSchrijftPuntEnFWInXX()
         GeenXX()
         Using F As New Litergrando()
