@@ -202,7 +202,9 @@ Quest4: 'Middeldeel.
             Letter = L(k)
             TabelOpstellen()
             For J = 1 To N
-                If InStr(Woord(J), BeginVan) <> 0 Then
+                ' The part before the ? begins the word and the ? is one letter, so the word is
+                ' as long as the pattern: "k?to" gives kato, not katoj.
+                If InStr(Woord(J), BeginVan) = 1 And Len(Woord(J)) = Len(Vorto) Then
                     If Mid(Woord(J), Len(BeginVan) + 2, Len(EindVan)) = EindVan Then
                         XY = InStr(Tekst(J), "y") 'Gehele rij m. de letter y erin.
                         Gegevens = Mid(Tekst(J), XY + 1, Len(Tekst(J)))

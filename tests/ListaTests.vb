@@ -47,9 +47,12 @@ Public Class ListaTests
     End Sub
 
     <Fact>
-    Public Sub VraagtekenInHetMidden()
+    Public Sub VraagtekenInHetMiddenIsEenLetterNaHetBegin()
         Zoek("k?to")
-        Assert.Contains("kato", Kolom(F.Lijst1, 0))
+        Assert.Equal({"kato"}, Kolom(F.Lijst1, 0))
+        F.OpkuisenEspx()
+        Zoek("ab?lo")
+        Assert.Equal({"abelo"}, Kolom(F.Lijst1, 0))
     End Sub
 
     <Fact>
