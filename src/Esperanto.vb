@@ -61,7 +61,7 @@ Public Class Esperanto
         Uitleggen.Clear()
         Lijst.Font = New Font(Lijst.Font.FontFamily, CSng(Punt), Lijst.Font.Style)
         TROV = 0
-        Letter = L(InStr("ABCÆDEFGØHÐIJÅKLMNOPRSÞTUÝVZ", UCase(Mid(Vorto, 1, 1))))
+        Letter = TabelVan(Vorto)
         If Letter <> "" Then
             TabelOpstellen()
             For J = 1 To N

@@ -159,9 +159,8 @@ EventExitSub:
         If InStr(Vorto, "?") <> 1 Then GoTo Quest4
 Quest3: 'Begin.
         NVorto = Mid(Vorto, 2, Len(Vorto) - 1)
-        ' Only the table for the first character is loaded, named by L() at that character's place
-        ' in the alphabet: "kato" gives "KK", "æevalo" gives "CX".
-        Letter = L(InStr("ABCÆDEFGØHÐIJÅKLMNOPRSÞTUÝVZ", UCase(Mid(NVorto, 1, 1))))
+        ' Only the table for the first character is loaded.
+        Letter = TabelVan(NVorto)
         TabelOpstellen()
         For J = 1 To N
             If Woord(J) = NVorto Then

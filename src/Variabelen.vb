@@ -46,6 +46,13 @@ Module Variabelen
         L(27) = "VV"
         L(28) = "ZZ"
     End Sub
+    ''' <summary>
+    ''' The table in L() for a word's first letter, by that letter's place in the alphabet:
+    ''' "kato" gives "KK", "æevalo" gives "CX"; a first character outside it gives the unset L(0).
+    ''' </summary>
+    Public Function TabelVan(ByVal W As String) As String
+        Return L(InStr("ABCÆDEFGØHÐIJÅKLMNOPRSÞTUÝVZ", UCase(Mid(W, 1, 1))))
+    End Function
     Public Sub TabelOpstellen()
         FileOpen(1, file_name & Letter & ".TXT", OpenMode.Input)
         A = 1
