@@ -94,7 +94,7 @@ Public Class Achtervoegsels
             .Add(" ~obl~", "~szor, szorzóképző", "tri", "trioble")
             .Add("", "", "három", "háromszor")
             .Add(" ~on~", "tört", "kvar", "kvarono")
-            .Add("", "", "négy", "négy")
+            .Add("", "", "négy", "negyed")
             .Add(" ~op~", "~csoport", "du", "duope")
             .Add("", "", "kettő", "ketten")
             .Add(" ~uj~", "~ország, tartály, ~fa", "anglo", "Anglujo")

@@ -108,6 +108,8 @@ Public Class VenstersTests
             Next
             Assert.Equal({32, 80}, Tellen)
             Assert.Equal({"bo~", " ~aĉ~"}, {V.DataGridView1.Rows(0).Cells(0).Value, A.DataGridView1.Rows(0).Cells(0).Value})
+            Dim Kvarono As Integer = A.DataGridView1.Rows.Cast(Of DataGridViewRow)().First(Function(R) R.Cells(3).Value = "kvarono").Index
+            Assert.Equal("negyed", A.DataGridView1.Rows(Kvarono + 1).Cells(3).Value)
         End Using
     End Sub
 
