@@ -26,7 +26,7 @@ Public Class Litergrando
                 Punt = 12.0! : FW = 23
             End If
             If Option14.Checked Then
-                Punt = 14.0! : FW = 24
+                Punt = 14.0! : FW = 20
             End If
         End If
 
@@ -46,12 +46,13 @@ Public Class Litergrando
         End If
 
 
-        ' Val reads only the leading number, so "25x" gives 25 and text without digits gives 0.
-        If Me.TextBox3.Text <> "" Then
+        ' Val reads only the leading number, so "25x" gives 25. A count outside the 20-40 that the
+        ' dialog shows, or text without digits, keeps the count of the chosen size.
+        If Val(Me.TextBox3.Text) >= 20 And Val(Me.TextBox3.Text) <= 40 Then
             FW = Val(Me.TextBox3.Text)
-        Else
-            ' An empty box resets FW from Punt alone, so the BLD-specific counts set above never
-            ' reach the file in that case.
+        ElseIf BLD <> 1.2 And BLD <> 1.4 Then
+            ' At the base scale the count follows Punt alone; at 1.2 and 1.4 the blocks above
+            ' have set it.
             If Punt = 8 Then FW = 40
             If Punt = 10 Then FW = 37
             If Punt = 12 Then FW = 29
@@ -152,13 +153,5 @@ Public Class Litergrando
 
             TextBox8.Text = "      8 pont = " + "29 szó" : TextBox10.Text = "    10 pont = " + "23 szó" : TextBox12.Text = "    12 pont = " + "19 szó" : TextBox14.Text = "    14 pont = " + "17 szó"
         End If
-    End Sub
-
-    ''' <summary>
-    ''' FW changes on every keystroke, before OK is pressed. Closing the dialog any other way keeps
-    ''' the typed value in FW but writes nothing to the file.
-    ''' </summary>
-    Private Sub TextBox3_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox3.TextChanged
-        FW = Val(Me.TextBox3.Text)
     End Sub
 End Class

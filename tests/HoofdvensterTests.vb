@@ -38,12 +38,13 @@ Public Class HoofdvensterTests
     End Sub
 
     ''' <summary>
-    ''' Betűméret is opened by its button and its OK pressed once it shows: a count of "abc" and
-    ''' then one of "-5", the second read back at the next start.
+    ''' Betűméret is opened by its button and its OK pressed once it shows, with counts outside the
+    ''' 20-40 that it shows: the chosen size's 29 words are kept, and written. A -5 that an XX.TXT
+    ''' already holds is read at the next start and gives 29 words at the lookup.
     ''' </summary>
     <Fact>
-    Public Sub WoordenaantalOnderEenGeeftDeBasisrij()
-        For Each Aantal As String In {"abc", "-5"}
+    Public Sub WoordenaantalBuiten20Tot40GeeftDeBasisrij()
+        For Each Aantal As String In {"abc", "-5", "100"}
             Dim Venster As Litergrando = Global.Hungara_Esp.My.MyProject.Forms.Litergrando
             AddHandler Venster.Shown, Sub()
                                           Venster.TextBox3.Text = Aantal
@@ -55,6 +56,13 @@ Public Class HoofdvensterTests
             Assert.Equal({29, 8}, {FW, E.Lijst.Items.Count})
         Next
         Gegevensindex1 = New RecordIndex1()
+        E.Dispose()
+        E = Hoofdvenster()
+        Assert.Equal(29, FW)
+        Gegevensindex1.FW = -5
+        FileOpen(1, "XX.TXT", OpenMode.Random)
+        FilePut(1, Gegevensindex1, 1)
+        FileClose(1)
         E.Dispose()
         E = Hoofdvenster()
         Assert.Equal(-5, FW)

@@ -60,21 +60,30 @@ Public Class VenstersTests
         End Using
     End Sub
 
-    <Fact>
-    Public Sub BetumeretSchrijftPuntEnFWInXX()
+    ''' <summary>
+    ''' The record that Betűméret's OK writes to XX.TXT for the size that Optie picks, the count box
+    ''' left empty.
+    ''' </summary>
+    Private Function Bewaard(ByVal Optie As Func(Of Litergrando, RadioButton)) As RecordIndex1
         GeenXX()
         Using F As New Litergrando()
             F.Show()
-            F.Option14.Checked = True
+            Optie(F).Checked = True
             F.OK_Button.PerformClick()
         End Using
-        Dim R As RecordIndex1
         FileOpen(1, "XX.TXT", OpenMode.Random)
-        FileGet(1, R, 1)
+        FileGet(1, Bewaard, 1)
         FileClose(1)
         GeenXX()
+    End Function
+
+    <Fact>
+    Public Sub BetumeretSchrijftPuntEnFWInXX()
+        Dim R As RecordIndex1 = Bewaard(Function(F) F.Option14)
         Assert.Equal(24S, R.FW)
         Assert.Equal(14.0, R.Punt)
+        BLD = 1.2
+        Assert.Equal(23S, Bewaard(Function(F) F.Option12).FW)
     End Sub
 
     <Fact>
