@@ -64,6 +64,9 @@ Public Class Uitleg_Esp
         ElseIf KeyAscii = 13 And Vorto <> "" Then
             ZoekKnop.Visible = False
             Opzoeken()
+            ' The Enter is not typed: Vorto and the box keep the word searched for.
+            eventArgs.Handled = True
+            Exit Sub
         End If
 
         ' Each control code and its target code both give the target code, so a shortcut and
@@ -120,6 +123,7 @@ Public Class Uitleg_Esp
         AnderWoordKnop.Visible = False
         Vorto = TextWoord.Text
         If Vorto = "" Then Exit Sub
+        Lijst.Rows.Clear()
         Dim I As Integer
         ' Letter is set before TabelOpstellen runs, and Tekst and N are read only after that call.
         For I = 1 To 28
@@ -158,6 +162,7 @@ Public Class Uitleg_Esp
         End If
         ZoekKnop.Cursor = Cursors.WaitCursor
         Opzoeken()
+        ZoekKnop.Cursor = Cursors.Default
     End Sub
 
     Private Sub AnderWoordKnop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AnderWoordKnop.Click

@@ -30,7 +30,9 @@ Public Class VenstersTests
             F.Show()
             Vorto = "macs"
             F.TextWoord.Text = "macs"
-            F.Opzoeken()
+            Getypt(F.TextWoord, ChrW(13))
+            Getypt(F.TextWoord, ChrW(13))
+            Assert.Equal({"macs", "macs"}, {Vorto, F.TextWoord.Text})
             Assert.Equal({"kato ", "katoj "}, Kolom(F.Lijst, 0))
             Assert.Equal({" MACSka [áll] // kateto: kiscica", " MACSkák [áll]"}, Kolom(F.Lijst, 1))
             Assert.Equal("A szótár  2x tartalmazza a(z) 'macs' címkét", F.AantalText.Text)
