@@ -130,7 +130,6 @@ EventExitSub:
         A = 0
         X = 0
         BL = 0
-        Me.Lijst1.Cursor = System.Windows.Forms.Cursors.WaitCursor
         TextVolledigWoord.Visible = False
         Lijst1.Visible = True
         If Vorto = "" Then TextWoord.Focus() : Exit Sub 'Zoekveld leeg.
@@ -147,6 +146,8 @@ EventExitSub:
             AnderWoordKnop.Visible = True
             Exit Sub
         End If
+        Me.Lijst1.Cursor = System.Windows.Forms.Cursors.WaitCursor
+        Lijst1.Rows.Clear()
         ' Vorto is rebuilt from the box and lowercased. ZoekVorto keeps the case as typed.
         Vorto = TextWoord.Text
         ZoekVorto = Vorto
@@ -247,9 +248,10 @@ Quest5: 'Doordeel.
             Letter = L(k)
             TabelOpstellen()
             For J = 1 To N
-                ' The * may match an empty middle: "ka*o" accepts both "kato" and "kao".
+                ' The * may match an empty middle: "ka*o" accepts both "kato" and "kao". The head
+                ' and the tail do not overlap: "kat*to" does not accept "kato".
                 If InStr(Woord(J), BeginVan) = 1 Then 'Ddeel voor de * m.
-                    If Len(Woord(J)) > Len(BeginVan) Then
+                    If Len(Woord(J)) > Len(BeginVan) And Len(Woord(J)) >= Len(BeginVan) + Len(EindVan) Then
                         If Mid(Woord(J), Len(Woord(J)) - Len(EindVan) + 1, Len(EindVan)) = EindVan Then 'Deel na de *.
                             XY = InStr(Tekst(J), "y")
                             Gegevens = Mid(Tekst(J), XY + 1, Len(Tekst(J)))
@@ -302,6 +304,7 @@ Ready:
         If Vorto = "" Then TextWoord.Focus() : Exit Sub
         Me.ZoekKnop.Cursor = System.Windows.Forms.Cursors.WaitCursor
         Opzoeken()
+        Me.ZoekKnop.Cursor = System.Windows.Forms.Cursors.Default
     End Sub
 
     Private Sub AnderWoordKnop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AnderWoordKnop.Click

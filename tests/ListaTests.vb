@@ -25,6 +25,7 @@ Public Class ListaTests
     <Fact>
     Public Sub GewoneTekenreeks()
         Zoek("ka")
+        Getypt(F.TextWoord, ChrW(13))
         Assert.Equal({"kafo", "kaj", "kanti", "kapo", "kato", "katoj"}, Kolom(F.Lijst1, 0))
         Assert.Equal(" kávé [gaszt]", Kolom(F.Lijst1, 1)(0))
         Assert.Equal("A lista  6x tartalmazza a(z) 'ka' karaktersort ", F.AantalText.Text)
