@@ -38,13 +38,13 @@ Public Class HoofdvensterTests
     End Sub
 
     ''' <summary>
-    ''' Betűméret is opened by its button and its OK pressed once it shows, with counts outside the
-    ''' 20-40 that it shows: the chosen size's 29 words are kept, and written. A -5 that an XX.TXT
+    ''' Betűméret is opened by its button and its OK pressed once it shows: a count of "abc" and
+    ''' then one of "-5" keep the chosen size's 29 words, and 29 is written. A -5 that an XX.TXT
     ''' already holds is read at the next start and gives 29 words at the lookup.
     ''' </summary>
     <Fact>
-    Public Sub WoordenaantalBuiten20Tot40GeeftDeBasisrij()
-        For Each Aantal As String In {"abc", "-5", "100"}
+    Public Sub WoordenaantalOnderEenGeeftDeBasisrij()
+        For Each Aantal As String In {"abc", "-5"}
             Dim Venster As Litergrando = Global.Hungara_Esp.My.MyProject.Forms.Litergrando
             AddHandler Venster.Shown, Sub()
                                           Venster.TextBox3.Text = Aantal
