@@ -6,7 +6,7 @@ Public Class List_Esp
 
     End Sub
 
-    Private Sub UitgEsp_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub List_Esp_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Letters()
         OpkuisenEspx()
         ' At BLD = 1.4, fonts shrink and the bottom row moves up 50 pixels to fit the smaller

@@ -73,7 +73,7 @@ Public Class Litergrando
         Me.Close()
     End Sub
 
-    Private Sub Dialog1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Litergrando_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         If BLD = 1.2 Then
         End If
 
