@@ -8,7 +8,7 @@ Public Class List_Esp
 
     Private Sub List_Esp_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Letters()
-        OpkuisenEspx()
+        Opkuisen()
         ' At BLD = 1.4, fonts shrink and the bottom row moves up 50 pixels to fit the smaller
         ' window.
         If BLD = 1.4 Then
@@ -53,7 +53,7 @@ Public Class List_Esp
         TextWoord.Focus()
         If KeyAscii = 13 And Vorto = "" Then
             ZoekKnop.Visible = False
-            OpkuisenEspx()
+            Opkuisen()
             GoTo EventExitSub
         ElseIf KeyAscii = 13 And Vorto <> "" Then
             ZoekKnop.Visible = False
@@ -75,7 +75,7 @@ Public Class List_Esp
                 ElseIf XYZ And KeyAscii = 8 Then
                     If Len(Vorto) = 0 Then
                         ZoekKnop.Visible = False
-                        OpkuisenEspx()
+                        Opkuisen()
                         GoTo EventExitSub
                     End If
                     Vorto = Mid(Vorto, 1, Len(Vorto) - 1)
@@ -308,7 +308,7 @@ Ready:
     End Sub
 
     Private Sub AnderWoordKnop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AnderWoordKnop.Click
-        OpkuisenEspx()
+        Opkuisen()
     End Sub
 
     Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
@@ -330,26 +330,26 @@ Ready:
     End Sub
 
     Private Sub Lijst_MouseClick1(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
-        OpkuisenEspx()
+        Opkuisen()
     End Sub
 
     Private Sub Eraro_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
-        OpkuisenEspx()
+        Opkuisen()
     End Sub
 
     Private Sub Lijst_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
-        OpkuisenEspx()
+        Opkuisen()
     End Sub
 
     Private Sub TextBox2_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
-        OpkuisenEspx()
+        Opkuisen()
     End Sub
 
     ''' <summary>
     ''' ZoekKnop and AnderWoordKnop share one spot, so this and the end of Opzoeken always show
     ''' exactly one of them.
     ''' </summary>
-    Sub OpkuisenEspx()
+    Sub Opkuisen()
         ZoekKnop.Visible = True
         AnderWoordKnop.Visible = False
         TextVolledigWoord.Visible = True
@@ -366,14 +366,14 @@ Ready:
     End Sub
 
     Private Sub Lijst_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
-        OpkuisenEspx()
+        Opkuisen()
     End Sub
 
     Private Sub TextVolledigWoord_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles TextVolledigWoord.MouseClick
-        OpkuisenEspx()
+        Opkuisen()
     End Sub
 
     Private Sub AantalText_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles AantalText.MouseClick
-        OpkuisenEspx()
+        Opkuisen()
     End Sub
 End Class

@@ -51,7 +51,7 @@ Public Class ListaTests
     Public Sub VraagtekenInHetMiddenIsEenLetterNaHetBegin()
         Zoek("k?to")
         Assert.Equal({"kato"}, Kolom(F.Lijst1, 0))
-        F.OpkuisenEspx()
+        F.Opkuisen()
         Zoek("ab?lo")
         Assert.Equal({"abelo"}, Kolom(F.Lijst1, 0))
     End Sub
@@ -60,7 +60,7 @@ Public Class ListaTests
     Public Sub SpatieVooraanGeeftEenHoofdwoord()
         Zoek(" kato")
         Assert.Equal({"kato", " macska [áll] // kateto: kiscica"}, {Kolom(F.Lijst1, 0).Single(), Kolom(F.Lijst1, 1).Single()})
-        F.OpkuisenEspx()
+        F.Opkuisen()
         Zoek(" æevalo")
         Assert.Equal({"æevalo", " ló [áll]"}, {Kolom(F.Lijst1, 0).Single(), Kolom(F.Lijst1, 1).Single()})
     End Sub
