@@ -41,9 +41,8 @@ Public Class List_Esp
     Private Sub TextWoord_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles TextWoord.KeyDown
         ' KeyDown fires before KeyPress, so XYZ tells KeyPress whether a character code 8 came
         ' from the Backspace key itself (-1) or from another key combination (0).
-        Dim KeyCode As Short = eventArgs.KeyCode
         XYZ = 0
-        If KeyCode = System.Windows.Forms.Keys.Back Then
+        If eventArgs.KeyCode = System.Windows.Forms.Keys.Back Then
             XYZ = -1
         End If
     End Sub

@@ -1,5 +1,4 @@
 Option Explicit On
-Imports System.Windows.Forms
 Public Class Uitleg_Esp
     Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click
         YY = 0
@@ -45,9 +44,8 @@ Public Class Uitleg_Esp
     Private Sub TextWoord_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles TextWoord.KeyDown
         ' KeyDown runs before KeyPress, so XYZ tells KeyPress whether this key press was the real
         ' Backspace key.
-        Dim KeyCode As Short = eventArgs.KeyCode
         XYZ = 0
-        If KeyCode = 8 Then XYZ = -1  '  Backspace-toets van de EINGEVOERDE Tekst
+        If eventArgs.KeyCode = Keys.Back Then XYZ = -1  '  Backspace-toets van de EINGEVOERDE Tekst
     End Sub
 
     Private Sub TextWoord_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles TextWoord.KeyPress
@@ -144,7 +142,6 @@ Public Class Uitleg_Esp
                 End If
             Next K
         Next I
-        AantalText.Text = CStr(Me.Visible)
         AantalText.Text = "A szótár " & Str(YY) & "x tartalmazza a(z) '" & Vorto & "' címkét"
 
         ' This string has 28 characters, one for each pass of the letter loop.

@@ -10,10 +10,8 @@ Public Class Vignet_Esp
     End Sub
 
     Private Sub Lijst1_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Lijst1.SelectedIndexChanged
-        Dim Pad As String
         Dim IX, Toets, WN As Integer
         Dim PL As Integer
-        Pad = Application.StartupPath + "\"
 
         Dim telnw As Integer = 0
 
