@@ -35,7 +35,6 @@ Public Class Hilfe
         Me.Button3.Visible = True
         Me.TextBox3.Visible = False
         Me.TextBox2d.Visible = False
-        Me.TextBox2e.Visible = False
     End Sub
 
     ''' <summary>

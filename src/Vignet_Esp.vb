@@ -55,8 +55,6 @@ Public Class Vignet_Esp
         'lege de lijsten
         Lijst.Rows.Clear()
         Letters()
-        Lijst.Rows.Clear()
-        telnw = 0
 
         'doorloopt de letters in L()
         For Toets = 1 To 28
