@@ -50,13 +50,6 @@ Public Class Litergrando
         ' dialog shows, or text without digits, keeps the count of the chosen size.
         If Val(Me.TextBox3.Text) >= 20 And Val(Me.TextBox3.Text) <= 40 Then
             FW = Val(Me.TextBox3.Text)
-        ElseIf BLD <> 1.2 And BLD <> 1.4 Then
-            ' At the base scale the count follows Punt alone; at 1.2 and 1.4 the blocks above
-            ' have set it.
-            If Punt = 8 Then FW = 40
-            If Punt = 10 Then FW = 37
-            If Punt = 12 Then FW = 29
-            If Punt = 14 Then FW = 24
         End If
 
         ' File number 1 is closed first because FileOpen fails if that number is still open.
